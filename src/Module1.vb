@@ -4,11 +4,11 @@ Module Module1
     ''' Opens Form4 with 空ファイル作成 and the data files given as arguments, then writes the chosen entry to standard output.
     ''' </summary>
     Sub Main(ByVal args() As String)
-        Dim form As New Form4()
-        form.ListBox_データファイルリスト.Items.Add("空ファイル作成")
-        form.ListBox_データファイルリスト.Items.AddRange(args)
-        form.ShowDialog()
-        Console.WriteLine(form.ListBox_データファイルリスト.SelectedItem)
+        Dim 画面 As New Form4()
+        画面.ListBox_データファイルリスト.Items.Add("空ファイル作成")
+        画面.ListBox_データファイルリスト.Items.AddRange(args)
+        画面.ShowDialog()
+        Console.WriteLine(画面.ListBox_データファイルリスト.SelectedItem)
     End Sub
 
 End Module
