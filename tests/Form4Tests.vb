@@ -34,27 +34,27 @@ Public Class Form4Tests
     End Function
 
     <Fact>
-    Public Sub J1_J3_起動すると空ファイル作成と引数のファイルが並び空ファイル作成を選ぶと渡される()
+    Public Sub 起動すると空ファイル作成と引数のファイルが並び空ファイル作成を選ぶと渡される()
         Dim 一覧 As Object() = Nothing
         Assert.Equal("空ファイル作成", 起動して選ぶ({"a.dat", "b.dat"}, 0, 一覧))
         Assert.Equal(New Object() {"空ファイル作成", "a.dat", "b.dat"}, 一覧)
     End Sub
 
     <Fact>
-    Public Sub J4_有るデータファイルを選ぶとそのパスが渡される()
+    Public Sub 有るデータファイルを選ぶとそのパスが渡される()
         Dim パス = IO.Path.GetTempFileName()
         Assert.Equal(パス, 起動して選ぶ({パス}, 1, Nothing))
     End Sub
 
     <Fact>
-    Public Sub J2_選ばずに読み込むと画面は残る()
+    Public Sub 選ばずに読み込むと画面は残る()
         Dim f = 表示した画面()
         f.Button_データファイルを読み込む.PerformClick()
         Assert.True(f.Visible)
     End Sub
 
     <Fact>
-    Public Sub J5_無いデータファイルを選ぶとエラーが出て画面は残る()
+    Public Sub 無いデータファイルを選ぶとエラーが出て画面は残る()
         Dim f = 表示した画面()
         Dim 見出し As String = Nothing
         後で(Sub()
